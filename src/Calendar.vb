@@ -15,7 +15,7 @@ Public Class Calendar
 
     Private Sub Calendar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Establish connection with the appropriate database
-        conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Documents and Settings\zalvazo\My Documents\Databases\Calendar.mdb; User Id=admin;Password=;"
+        conn.ConnectionString = My.Settings.CalendarConnectionString
 
         'Initialize the DataAdapter commands
         da.UpdateCommand = New OleDb.OleDbCommand("UPDATE Calendar SET Comments = @Comments WHERE CalendarDate = @CalendarDate")

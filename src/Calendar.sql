@@ -1,0 +1,4 @@
+CREATE TABLE Calendar (
+    CalendarDate DATETIME,
+    Comments VARCHAR(500)
+);
