@@ -83,10 +83,13 @@ Public Class CalendarTests
     Public Sub AheadAndBackShowTheNextAndThePreviousMonthWithTheirNotes()
         Store(FirstOfMonth(1).AddDays(4), "Next month")
         Store(FirstOfMonth(-1).AddDays(4), "Last month")
+        Store(FirstOfMonth(0).AddDays(8), "This month")
         form.Show()
         Click("Ahead", 1)
         Assert.Equal(Format(FirstOfMonth(1), "MMMM (yyyy)"), form.Controls("lblDate").Text)
         Assert.Equal("Next month", Box(FirstOfMonth(1), 5).Text.Trim())
+        ' The box that held this month's 9th never holds next month's 5th.
+        Assert.Equal("", Box(FirstOfMonth(0), 9).Text)
         Click("Back", 2)
         Assert.Equal(Format(FirstOfMonth(-1), "MMMM (yyyy)"), form.Controls("lblDate").Text)
         Assert.Equal("Last month", Box(FirstOfMonth(-1), 5).Text.Trim())
