@@ -58,6 +58,12 @@ Public Class CalendarTests
         Application.DoEvents()
     End Sub
 
+    Private Sub Click(ByVal button As String, ByVal times As Integer)
+        For i As Integer = 1 To times
+            CType(form.Controls(button), Button).PerformClick()
+        Next
+    End Sub
+
     Private Shared Function FirstOfMonth(ByVal months As Integer) As Date
         Return DateSerial(Now.Year, Now.Month + months, 1)
     End Function
@@ -71,12 +77,6 @@ Public Class CalendarTests
         Assert.Equal("01", Box(first, 1, "lblD").Text)
         Assert.True(Box(first, 1).Visible)
         Assert.Equal("Dentist at 9", Box(first, 10).Text.Trim())
-    End Sub
-
-    Private Sub Click(ByVal button As String, ByVal times As Integer)
-        For i As Integer = 1 To times
-            CType(form.Controls(button), Button).PerformClick()
-        Next
     End Sub
 
     <Fact>
