@@ -80,16 +80,17 @@ Namespace Global.System.Data.OleDb
         Public Property DeleteCommand As OleDbCommand
 
         Public Function Fill(ByVal dataSet As DataSet) As Integer
-            Using adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter(SelectCommand.ToSqlite())
+            Using command As Global.Mono.Data.Sqlite.SqliteCommand = SelectCommand.ToSqlite(),
+                  adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter(command)
                 Return adapter.Fill(dataSet)
             End Using
         End Function
 
         Public Function Update(ByVal dataSet As DataSet) As Integer
-            Using adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter
-                adapter.InsertCommand = InsertCommand.ToSqlite()
-                adapter.UpdateCommand = UpdateCommand.ToSqlite()
-                adapter.DeleteCommand = DeleteCommand.ToSqlite()
+            Using insert As Global.Mono.Data.Sqlite.SqliteCommand = InsertCommand.ToSqlite(),
+                  change As Global.Mono.Data.Sqlite.SqliteCommand = UpdateCommand.ToSqlite(),
+                  delete As Global.Mono.Data.Sqlite.SqliteCommand = DeleteCommand.ToSqlite(),
+                  adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter With {.InsertCommand = insert, .UpdateCommand = change, .DeleteCommand = delete}
                 Return adapter.Update(dataSet)
             End Using
         End Function
