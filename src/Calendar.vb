@@ -184,8 +184,8 @@ Public Class Calendar
                         ' The match is on the full date, so a stored CalendarDate with a time of
                         ' day never matches a box, whose Tag is a midnight date.
                         If c.Tag = ds.Tables(0).Rows(intRowNumber).Item("CalendarDate").ToString Then
-                            ' The note is shown after a leading line break, and saving writes the
-                            ' whole box text back, break included.
+                            ' The note is shown after a leading line break, which UpdateCalendar
+                            ' drops again when it saves the box.
                             c.Text = vbCrLf & ds.Tables(0).Rows(intRowNumber).Item("Comments").ToString
                         End If
                     End If
@@ -197,8 +197,8 @@ Public Class Calendar
     End Sub
 
     ''' <summary>
-    ''' Save a box's text into the row for its Tag date, adding the row if none is loaded. An empty
-    ''' box changes nothing here, but pending changes are still sent.
+    ''' Save a box's text, less its leading line breaks, into the row for its Tag date, adding the
+    ''' row if none is loaded. An empty box changes nothing here, but pending changes are still sent.
     ''' </summary>
     Private Sub UpdateCalendar(ByVal rtb As RichTextBox)
         Dim f As Boolean
@@ -213,7 +213,7 @@ Public Class Calendar
                 If ds.Tables(0).Rows(Counter).Item("CalendarDate").ToString = rtb.Tag Then
                     row = ds.Tables(0).Rows(Counter)
                     row.BeginEdit()
-                    row("Comments") = rtb.Text
+                    row("Comments") = rtb.Text.TrimStart(vbCr, vbLf)
                     row.EndEdit()
                     'Don't add anything
                     f = False
@@ -222,7 +222,7 @@ Public Class Calendar
             'Add the record if it was not in the table
             If f Then
                 row = ds.Tables(0).NewRow()
-                row("Comments") = rtb.Text
+                row("Comments") = rtb.Text.TrimStart(vbCr, vbLf)
                 row("CalendarDate") = rtb.Tag
                 ds.Tables(0).Rows.Add(row)
             End If
@@ -391,8 +391,8 @@ Public Class Calendar
     End Sub
 
     ''' <summary>
-    ''' On closing, delete the row of each box whose text is 3 characters or fewer. This covers a
-    ''' box holding only the leading line break from FillFields.
+    ''' On closing, delete the row of each box whose text is blank: empty, or only line breaks and
+    ''' spaces, such as the leading line break from FillFields.
     ''' </summary>
     Private Sub Calendar_Close(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         Dim c As Control
@@ -402,7 +402,7 @@ Public Class Calendar
         For Each c In Controls
             For intIterator = 1 To 42
                 If c.Name = "D" & intIterator Then
-                    If c.Text.Length <= 3 Then
+                    If c.Text.Trim().Length = 0 Then
                         ' Hidden boxes are empty too, so their Tags are passed as well. A box
                         ' never tagged passes Nothing, which becomes the default Date and matches
                         ' no row.

@@ -39,7 +39,7 @@ Public Class CalendarTests
         Using command As New SqliteCommand("SELECT CalendarDate, Comments FROM Calendar ORDER BY CalendarDate", database)
             Using reader As SqliteDataReader = command.ExecuteReader()
                 While reader.Read()
-                    rows.Add(reader.GetDateTime(0).ToString("yyyy-MM-dd") & " " & reader.GetString(1).Trim())
+                    rows.Add(reader.GetDateTime(0).ToString("yyyy-MM-dd") & " " & reader.GetString(1))
                 End While
             End Using
         End Using
@@ -113,7 +113,8 @@ Public Class CalendarTests
         Store(first.AddDays(2), "Keep")
         Store(first.AddDays(3), "Drop")
         form.Show()
-        Box(first, 4).Text = ""
+        ' Deleting the note's words leaves the line break that leads it.
+        Box(first, 4).Text = vbCrLf
         MoveFocus(Box(first, 4), Box(first, 3))
         form.Close()
         Assert.Equal({first.AddDays(2).ToString("yyyy-MM-dd") & " Keep"}, Stored())
@@ -142,6 +143,25 @@ Public Class CalendarTests
         Store(first.AddYears(-1).AddDays(9), "Last year")
         form.Show()
         Assert.Equal("", Box(first, 10).Text)
+    End Sub
+
+    <Fact>
+    Public Sub AStoredNoteShownAndItsBoxLeftIsStoredUnchanged()
+        Dim first As Date = FirstOfMonth(0)
+        Store(first.AddDays(4), "Dentist")
+        form.Show()
+        MoveFocus(Box(first, 5), Box(first, 6))
+        Assert.Equal({first.AddDays(4).ToString("yyyy-MM-dd") & " Dentist"}, Stored())
+    End Sub
+
+    <Fact>
+    Public Sub ANoteOfThreeCharactersStaysAfterTheWindowCloses()
+        Dim first As Date = FirstOfMonth(0)
+        form.Show()
+        Box(first, 16).Text = "Gym"
+        MoveFocus(Box(first, 16), Box(first, 17))
+        form.Close()
+        Assert.Equal({first.AddDays(15).ToString("yyyy-MM-dd") & " Gym"}, Stored())
     End Sub
 
     <Fact>
