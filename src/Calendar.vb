@@ -198,34 +198,32 @@ Public Class Calendar
 
     ''' <summary>
     ''' Save a box's text, less its leading line breaks, into the row for its Tag date, adding the
-    ''' row if none is loaded. An empty box changes nothing here, but pending changes are still sent.
+    ''' row if none is loaded. An empty box empties its loaded row and adds none.
     ''' </summary>
     Private Sub UpdateCalendar(ByVal rtb As RichTextBox)
         Dim f As Boolean
         Dim row As DataRow
         Dim Counter As Integer
 
-        'Update if the textbox has text
-        If rtb.TextLength > 0 Then
-            f = True
-            'Find the current row and update it
-            For Counter = 0 To ds.Tables(0).Rows.Count - 1
-                If ds.Tables(0).Rows(Counter).Item("CalendarDate").ToString = rtb.Tag Then
-                    row = ds.Tables(0).Rows(Counter)
-                    row.BeginEdit()
-                    row("Comments") = rtb.Text.TrimStart(vbCr, vbLf)
-                    row.EndEdit()
-                    'Don't add anything
-                    f = False
-                End If
-            Next
-            'Add the record if it was not in the table
-            If f Then
-                row = ds.Tables(0).NewRow()
+        'Add a row only if the textbox has text
+        f = rtb.TextLength > 0
+        'Find the current row and update it, even to empty
+        For Counter = 0 To ds.Tables(0).Rows.Count - 1
+            If ds.Tables(0).Rows(Counter).Item("CalendarDate").ToString = rtb.Tag Then
+                row = ds.Tables(0).Rows(Counter)
+                row.BeginEdit()
                 row("Comments") = rtb.Text.TrimStart(vbCr, vbLf)
-                row("CalendarDate") = rtb.Tag
-                ds.Tables(0).Rows.Add(row)
+                row.EndEdit()
+                'Don't add anything
+                f = False
             End If
+        Next
+        'Add the record if it was not in the table
+        If f Then
+            row = ds.Tables(0).NewRow()
+            row("Comments") = rtb.Text.TrimStart(vbCr, vbLf)
+            row("CalendarDate") = rtb.Tag
+            ds.Tables(0).Rows.Add(row)
         End If
 
         ' Update(ds) writes the table named "Table" that Fill created, choosing INSERT, UPDATE or

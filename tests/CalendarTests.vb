@@ -121,6 +121,18 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptiedBoxStaysEmptyWhenItsMonthIsShownAgain()
+        Dim first As Date = FirstOfMonth(0)
+        Store(first.AddDays(3), "Drop")
+        form.Show()
+        Box(first, 4).Text = ""
+        MoveFocus(Box(first, 4), form.Controls("Ahead"))
+        Click("Ahead", 1)
+        Click("Back", 1)
+        Assert.Equal("", Box(first, 4).Text.Trim())
+    End Sub
+
+    <Fact>
     Public Sub AMonthStartingOnSundayPutsThe1stInD7AndHidesTheBoxesPastItsEnd()
         Dim months As Integer = 1
         While FirstOfMonth(months).DayOfWeek <> DayOfWeek.Sunday
