@@ -6,11 +6,11 @@ Public Class Calendar
     Private ds As New DataSet
     Private da As New OleDb.OleDbDataAdapter
     Private conn As New OleDb.OleDbConnection
-    Private strdate As Date = Now
+    Private dtShownMonth As Date = Now
     ''' <summary>
-    ''' strlbldate is always the 1st of strdate's month and drives the grid layout.
+    ''' dtFirstOfMonth is always the 1st of dtShownMonth's month and drives the grid layout.
     ''' </summary>
-    Private strlbldate As Date = DateSerial(strdate.Year, strdate.Month, 1)
+    Private dtFirstOfMonth As Date = DateSerial(dtShownMonth.Year, dtShownMonth.Month, 1)
 
 
     Private Sub Calendar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -36,7 +36,7 @@ Public Class Calendar
         da.DeleteCommand.Parameters.Add("@CalendarDate", OleDb.OleDbType.Date, 10, "CalendarDate")
 
         'Show what month and year it is
-        lblDate.Text = Format(strdate, "MMMM (yyyy)")
+        lblDate.Text = Format(dtShownMonth, "MMMM (yyyy)")
         ' FormatCalendar must run first because FillFields matches rows to boxes by the Tags it
         ' sets.
         FormatCalendar()
@@ -47,17 +47,17 @@ Public Class Calendar
     Private Sub Ahead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ahead.Click
         ' AddMonths clamps the day: 31 January plus one month is 28 or 29 February, and the next
         ' step gives 28 March. The drift is harmless because only month and year are read.
-        strdate = strdate.AddMonths(1)
-        strlbldate = DateSerial(strdate.Year, strdate.Month, 1)
-        lblDate.Text = Format(strdate, "MMMM (yyyy)")
+        dtShownMonth = dtShownMonth.AddMonths(1)
+        dtFirstOfMonth = DateSerial(dtShownMonth.Year, dtShownMonth.Month, 1)
+        lblDate.Text = Format(dtShownMonth, "MMMM (yyyy)")
         FormatCalendar()
         FillFields()
     End Sub
 
     Private Sub Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Back.Click
-        strdate = strdate.AddMonths(-1)
-        strlbldate = DateSerial(strdate.Year, strdate.Month, 1)
-        lblDate.Text = Format(strdate, "MMMM (yyyy)")
+        dtShownMonth = dtShownMonth.AddMonths(-1)
+        dtFirstOfMonth = DateSerial(dtShownMonth.Year, dtShownMonth.Month, 1)
+        lblDate.Text = Format(dtShownMonth, "MMMM (yyyy)")
         FormatCalendar()
         FillFields()
     End Sub
@@ -65,7 +65,7 @@ Public Class Calendar
     Private Sub FormatCalendar()
         Dim c As New Control
         Dim intDayOfWeek As Integer
-        Dim dtFirstSunday As Date
+        Dim dtRowTwoStart As Date
 
         'Hide everything on the form
         For Each c In Controls
@@ -86,40 +86,40 @@ Public Class Calendar
         ' DayOfWeek counts Sunday as 0 and Monday as 1, and the grid starts on Monday, so top-row
         ' box n matches DayOfWeek n from Monday to Saturday. Sunday has no box 0, so a month
         ' starting on Sunday goes to D7, the last column.
-        If strlbldate.DayOfWeek = DayOfWeek.Sunday Then
+        If dtFirstOfMonth.DayOfWeek = DayOfWeek.Sunday Then
             'Initialize the weird case where we start on Sunday for lblD7 and D7
             With lblD7
                 .Visible = True
-                .Text = Format(strlbldate, "dd")
+                .Text = Format(dtFirstOfMonth, "dd")
             End With
             D7.Visible = True
-            ' dtFirstSunday always holds the date shown in D8, the first box of row two.
-            dtFirstSunday = strlbldate.AddDays(1)
-            D7.Tag = strlbldate
+            ' dtRowTwoStart always holds the date shown in D8, the first box of row two.
+            dtRowTwoStart = dtFirstOfMonth.AddDays(1)
+            D7.Tag = dtFirstOfMonth
         Else
             For Each c In Controls
                 'If the control is a label, turn on the dates
                 If TypeOf c Is Label Then
                     'Initialize the beginning of every row in the calendar so we can add 7 easily each time
-                    For intDayOfWeek = strlbldate.DayOfWeek To 7
+                    For intDayOfWeek = dtFirstOfMonth.DayOfWeek To 7
                         If c.Name = "lblD" & intDayOfWeek Then
                             With c
                                 .Visible = True
-                                .Text = Format(strlbldate.AddDays(intDayOfWeek - strlbldate.DayOfWeek), "dd")
+                                .Text = Format(dtFirstOfMonth.AddDays(intDayOfWeek - dtFirstOfMonth.DayOfWeek), "dd")
                             End With
                         End If
                         ' 8 - DayOfWeek days after the 1st is the following Monday; for Wednesday
                         ' the 1st that is the 6th. For a Sunday start this would give 8, which is
                         ' why the Sunday branch sets it separately.
-                        dtFirstSunday = strlbldate.AddDays(7 - strlbldate.DayOfWeek + 1)
+                        dtRowTwoStart = dtFirstOfMonth.AddDays(7 - dtFirstOfMonth.DayOfWeek + 1)
                     Next
                     'If the control is a rtb, turn on the rtb and set intDayOfWeek to the beginning of the first row in the calendar
                 ElseIf TypeOf c Is RichTextBox Then
-                    For intDayOfWeek = strlbldate.DayOfWeek To 7
+                    For intDayOfWeek = dtFirstOfMonth.DayOfWeek To 7
                         If c.Name = "D" & intDayOfWeek Then
                             With c
                                 .Visible = True
-                                .Tag = strlbldate.AddDays(intDayOfWeek - strlbldate.DayOfWeek)
+                                .Tag = dtFirstOfMonth.AddDays(intDayOfWeek - dtFirstOfMonth.DayOfWeek)
                             End With
                         End If
                     Next
@@ -131,21 +131,21 @@ Public Class Calendar
             If TypeOf c Is Label Then
                 'For every Label except the first row
                 For intDayOfWeek = 8 To 42
-                    ' Box n from 8 to 42 shows dtFirstSunday plus n - 8 days, but only while still
+                    ' Box n from 8 to 42 shows dtRowTwoStart plus n - 8 days, but only while still
                     ' in the shown month, so boxes past its last day stay hidden.
-                    If c.Name = "lblD" & intDayOfWeek AndAlso DatePart("m", dtFirstSunday.AddDays(intDayOfWeek - 8)) = DatePart("m", strdate) Then
+                    If c.Name = "lblD" & intDayOfWeek AndAlso DatePart("m", dtRowTwoStart.AddDays(intDayOfWeek - 8)) = DatePart("m", dtShownMonth) Then
                         With c
                             .Visible = True
-                            .Text = Format(dtFirstSunday.AddDays(intDayOfWeek - 8), "dd")
+                            .Text = Format(dtRowTwoStart.AddDays(intDayOfWeek - 8), "dd")
                         End With
                     End If
                 Next
             ElseIf TypeOf c Is RichTextBox Then
                 For intDayOfWeek = 8 To 42
-                    If c.Name = "D" & intDayOfWeek AndAlso DatePart("m", dtFirstSunday.AddDays(intDayOfWeek - 8)) = DatePart("m", strdate) Then
+                    If c.Name = "D" & intDayOfWeek AndAlso DatePart("m", dtRowTwoStart.AddDays(intDayOfWeek - 8)) = DatePart("m", dtShownMonth) Then
                         With c
                             .Visible = True
-                            .Tag = dtFirstSunday.AddDays(intDayOfWeek - 8)
+                            .Tag = dtRowTwoStart.AddDays(intDayOfWeek - 8)
                         End With
                     End If
                 Next
@@ -161,7 +161,7 @@ Public Class Calendar
 
         ' The filter uses the month number only, so rows from that month in any year are loaded.
         ' Only those whose date equals a box Tag are shown.
-        da.SelectCommand = New OleDb.OleDbCommand("SELECT CalendarDate, Comments FROM Calendar WHERE Month(CalendarDate) = " & Month(strdate))
+        da.SelectCommand = New OleDb.OleDbCommand("SELECT CalendarDate, Comments FROM Calendar WHERE Month(CalendarDate) = " & Month(dtShownMonth))
         da.SelectCommand.Connection = conn
 
         conn.Open()
