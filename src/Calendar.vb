@@ -63,7 +63,7 @@ Public Class Calendar
     End Sub
 
     Private Sub FormatCalendar()
-        Dim c As New Control
+        Dim c As Control
         Dim intDayOfWeek As Integer
         Dim dtRowTwoStart As Date
 
