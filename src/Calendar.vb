@@ -201,12 +201,12 @@ Public Class Calendar
     ''' row if none is loaded. An empty box empties its loaded row and adds none.
     ''' </summary>
     Private Sub UpdateCalendar(ByVal rtb As RichTextBox)
-        Dim f As Boolean
+        Dim blnAddRow As Boolean
         Dim row As DataRow
         Dim Counter As Integer
 
         'Add a row only if the textbox has text
-        f = rtb.TextLength > 0
+        blnAddRow = rtb.TextLength > 0
         'Find the current row and update it, even to empty
         For Counter = 0 To ds.Tables(0).Rows.Count - 1
             If ds.Tables(0).Rows(Counter).Item("CalendarDate").ToString = rtb.Tag Then
@@ -215,11 +215,11 @@ Public Class Calendar
                 row("Comments") = rtb.Text.TrimStart(vbCr, vbLf)
                 row.EndEdit()
                 'Don't add anything
-                f = False
+                blnAddRow = False
             End If
         Next
         'Add the record if it was not in the table
-        If f Then
+        If blnAddRow Then
             row = ds.Tables(0).NewRow()
             row("Comments") = rtb.Text.TrimStart(vbCr, vbLf)
             row("CalendarDate") = rtb.Tag
